@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' Computes the inner diameter, velocity and slope. The slope is shown multiplied by 1000, and
     ''' Button29 reads it back from TextBox58, so the display format is part of that hand-off.
     ''' </summary>
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         Dim Qw As Double
         Dim d As Double
         Dim S As Double
@@ -112,13 +112,13 @@ Partial Public Class Form1
     ''' <summary>
     ''' Clears only the three outputs of Button30; the head results stay on screen.
     ''' </summary>
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         TextBox60.Clear()
         TextBox59.Clear()
         TextBox58.Clear()
     End Sub
 
-    Private Sub CheckBox19_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox19_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox19.CheckedChanged
         If CheckBox19.Checked = True Then
             TextBox56.Enabled = True
             ComboBox28.Enabled = True
@@ -143,7 +143,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox20_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox20_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox20.CheckedChanged
         If CheckBox20.Checked = True Then
             TextBox55.Enabled = True
         Else
@@ -155,7 +155,7 @@ Partial Public Class Form1
     ''' Uses the slope text in TextBox58, so Button30 must run first. If the inputs are changed
     ''' without rerunning Button30, the old slope is used.
     ''' </summary>
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         Dim Ho As Double
         Dim l As Double
         Dim kmp As Double
@@ -246,7 +246,7 @@ Partial Public Class Form1
     ''' Same calculation as Button30 on the second set of controls. Only the coefficient in l
     ''' differs, so any formula change must be made in both.
     ''' </summary>
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         Dim Qw As Double
         Dim d As Double
         Dim S As Double
@@ -300,13 +300,13 @@ Partial Public Class Form1
         TextBox64.Text = Format(i * 1000, "0.###")
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         TextBox66.Clear()
         TextBox65.Clear()
         TextBox64.Clear()
     End Sub
 
-    Private Sub CheckBox21_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox21_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox21.CheckedChanged
         If CheckBox21.Checked = True Then
             TextBox62.Enabled = True
             ComboBox31.Enabled = True
@@ -331,7 +331,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox22_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox22_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox22.CheckedChanged
         If CheckBox22.Checked = True Then
             TextBox61.Enabled = True
         Else
@@ -342,7 +342,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same as Button29, but reads the slope from TextBox64, so Button33 must run first.
     ''' </summary>
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         Dim Ho As Double
         Dim l As Double
         Dim kmp As Double

@@ -7,12 +7,12 @@ Imports System.Windows.Forms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
     'Расчет гидравлического уклона при расходе жидкости до 55 м3/ч
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim dq, D, XX, B0, b, b1, x, A1, c, I As Double
         Try
             dq = Convert.ToDouble(TextBox1.Text) / 1000
@@ -62,7 +62,7 @@ Partial Public Class Form1
     End Sub
 
     'Расчет напора
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim I, l, x, h, HM, HE, HK, HM1 As Double
         Try
             ' The gradient is read from the displayed text, not recomputed. An empty box, whether
@@ -132,7 +132,7 @@ Partial Public Class Form1
     End Sub
 
     'Очистка текстбоксов
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Once the gradient box is cleared, the head calculation asks for the gradient again.
         TextBox2.Clear()
         TextBox3.Clear()
@@ -140,7 +140,7 @@ Partial Public Class Form1
     End Sub
 
     'Включение или выключение расчета напора
-    Private Sub CheckBox1_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         ' Checking only re-enables the inputs. The result labels and boxes stay hidden until the
         ' head is computed again.
         If CheckBox1.Checked = True Then
@@ -167,7 +167,7 @@ Partial Public Class Form1
     End Sub
 
     'Включение или выключение геометрической высоты подъема
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked = True Then
             TextBox6.Enabled = True
         Else
@@ -176,7 +176,7 @@ Partial Public Class Form1
     End Sub
 
     'Расчет при расходе жидкости 55-120 м3/ч
-    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim dq, D, XX, B0, b, b1, x, A1, c, I As Double
         Try
             dq = Convert.ToDouble(TextBox9.Text) / 1000
@@ -220,14 +220,14 @@ Partial Public Class Form1
     End Sub
 
     'Очистка текстбоксов
-    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         TextBox12.Clear()
         TextBox11.Clear()
         TextBox10.Clear()
     End Sub
 
     'Включение или выключение расчета напора
-    Private Sub CheckBox3_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.Checked = True Then
             TextBox8.Enabled = True
             ComboBox4.Enabled = True
@@ -250,7 +250,7 @@ Partial Public Class Form1
     End Sub
 
     'Включение или выключение геометрической высоты подъема
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox4.Checked = True Then
             TextBox7.Enabled = True
         Else
@@ -259,7 +259,7 @@ Partial Public Class Form1
     End Sub
 
     'Нажатие кнопки "Расчет напора"
-    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim I, l, x, h, HM, HE, HK, HM1 As Double
         Try
             I = Convert.ToDouble(TextBox10.Text) / 1000
@@ -325,7 +325,7 @@ Partial Public Class Form1
     End Sub
 
     'Расчет при расходе жидкости 120-185 м3/ч
-    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim dq, D, XX, B0, b, b1, x, A1, c, I As Double
         Try
             dq = Convert.ToDouble(TextBox15.Text) / 1000
@@ -374,14 +374,14 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
     End Sub
 
     'Очистка текстбоксов
-    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
         TextBox18.Clear()
         TextBox17.Clear()
         TextBox16.Clear()
     End Sub
 
     'Включение или выключение расчета напора
-    Private Sub CheckBox5_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.Checked = True Then
             TextBox14.Enabled = True
             ComboBox7.Enabled = True
@@ -404,7 +404,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
     End Sub
 
     'Включение или выключение геометрической высоты подъема
-    Private Sub CheckBox6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
         If CheckBox6.Checked = True Then
             TextBox13.Enabled = True
         Else
@@ -413,7 +413,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
     End Sub
 
     'Нажатие кнопки "Расчет напора"
-    Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim I, l, x, h, HM, HE, HK, HM1 As Double
         Try
             I = Convert.ToDouble(TextBox16.Text) / 1000

@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Gradient for the first pipe type. It fills the inner diameter, velocity and gradient boxes.
     ''' Button11 later reads the gradient back from TextBox22, so this has to run first.
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim n As Double 'кинетический коэффициент
         Dim An As Double 'коэффициент A
         Dim Bn As Double 'коэффициент B
@@ -83,7 +83,7 @@ Partial Public Class Form1
     ''' After clearing, the next Button11 click stops with the "compute gradient" message, because
     ''' empty text does not convert.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         TextBox24.Clear()
         TextBox23.Clear()
         TextBox22.Clear()
@@ -93,7 +93,7 @@ Partial Public Class Form1
     ''' Turning the option off unchecks the height option and hides the head results. This keeps old
     ''' heads from staying on screen for inputs that can no longer be edited.
     ''' </summary>
-    Private Sub CheckBox7_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox7_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
         If CheckBox7.Checked = True Then
             TextBox20.Enabled = True
             ComboBox10.Enabled = True
@@ -115,7 +115,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
         If CheckBox8.Checked = True Then
             TextBox19.Enabled = True
         Else
@@ -127,7 +127,7 @@ Partial Public Class Form1
     ''' Head losses for the first pipe type. It combines the gradient from TextBox22 with length L
     ''' in metres, the local-loss factor Kp and an optional lift height Ha.
     ''' </summary>
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim Ha As Double 'геометрический напор
         Dim L As Double 'длина трубы
         Dim Kp As Double 'коэффициент, учитывающий вид трубопровода
@@ -226,7 +226,7 @@ Partial Public Class Form1
     ''' Same calculation as Button12 for the second pipe type, with its own Nn and Bn. Results go to
     ''' TextBox28–30, which Button14 reads.
     ''' </summary>
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim n As Double 'кинетический коэффициент
         Dim An As Double 'коэффициент A
         Dim Bn As Double 'коэффициент B
@@ -286,7 +286,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' After clearing, Button14 reports a missing gradient until Button15 is pressed again.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         TextBox30.Clear()
         TextBox29.Clear()
         TextBox28.Clear()
@@ -295,7 +295,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same reset as CheckBox7, for the second pipe type.
     ''' </summary>
-    Private Sub CheckBox9_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox9_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
         If CheckBox9.Checked = True Then
             TextBox26.Enabled = True
             ComboBox13.Enabled = True
@@ -317,7 +317,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
         If CheckBox10.Checked = True Then
             TextBox25.Enabled = True
         Else
@@ -328,7 +328,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same head calculation as Button11, reading the gradient from TextBox28.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Dim Ha As Double 'геометрический напор
         Dim L As Double 'длина трубы
         Dim Kp As Double 'коэффициент, учитывающий вид трубопровода
@@ -416,7 +416,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same calculation for the third pipe type. Results go to TextBox34–36, which Button17 reads.
     ''' </summary>
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim n As Double 'кинетический коэффициент
         Dim An As Double 'коэффициент A
         Dim Bn As Double 'коэффициент B
@@ -476,7 +476,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' After clearing, Button17 reports a missing gradient until Button18 is pressed again.
     ''' </summary>
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         TextBox36.Clear()
         TextBox35.Clear()
         TextBox34.Clear()
@@ -485,7 +485,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same reset as CheckBox7, for the third pipe type.
     ''' </summary>
-    Private Sub CheckBox11_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox11_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
         If CheckBox11.Checked = True Then
             TextBox32.Enabled = True
             ComboBox16.Enabled = True
@@ -507,7 +507,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
         If CheckBox12.Checked = True Then
             TextBox31.Enabled = True
         Else
@@ -518,7 +518,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same head calculation as Button11, reading the gradient from TextBox34.
     ''' </summary>
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Dim Ha As Double 'геометрический напор
         Dim L As Double 'длина трубы
         Dim Kp As Double 'коэффициент, учитывающий вид трубопровода

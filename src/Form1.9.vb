@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         'Расчет сточно - дренажной
         Dim Q, D, e2, de, V0, i1, lamda, m, A, B As Double
         Try
@@ -52,7 +52,7 @@ Partial Public Class Form1
         TextBox40.Text = Format(i1 * 1000, "0.###")
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         ' This clears only the three hydraulic outputs; the head results shown by Button20 stay on
         ' screen.
         TextBox42.Clear()
@@ -60,7 +60,7 @@ Partial Public Class Form1
         TextBox40.Clear()
     End Sub
 
-    Private Sub CheckBox13_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox13_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
         If CheckBox13.Checked = True Then
             TextBox38.Enabled = True
             ComboBox19.Enabled = True
@@ -77,7 +77,7 @@ Partial Public Class Form1
             Label88.Visible = False
             Label87.Visible = False
             CheckBox14.Enabled = False
-            TextBox31.Enabled = False
+            TextBox37.Enabled = False
             TextBox95.Visible = False
             TextBox94.Visible = False
             TextBox93.Visible = False
@@ -85,7 +85,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
         If CheckBox14.Checked = True Then
             TextBox37.Enabled = True
         Else
@@ -93,7 +93,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         'Расчет сточно - дренажной
         Dim i1, l, h, a, hd, hm, H1, Hn As Double
         Try
@@ -178,7 +178,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         'Расчет производственной системы
         Dim Q, D, e2, de, V0, lamda, m, A, B, i1 As Double
         Try
@@ -224,13 +224,13 @@ Partial Public Class Form1
         TextBox46.Text = Format(i1 * 1000, "0.###")
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         TextBox48.Clear()
         TextBox47.Clear()
         TextBox46.Clear()
     End Sub
 
-    Private Sub CheckBox15_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox15_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox15.CheckedChanged
         If CheckBox15.Checked = True Then
             TextBox44.Enabled = True
             ComboBox22.Enabled = True
@@ -254,7 +254,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox16.CheckedChanged
         If CheckBox16.Checked = True Then
             TextBox43.Enabled = True
         Else
@@ -262,7 +262,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         'Расчет производственной системы
         Dim i1, l, h, a, hd, hm, H1, Hn As Double
         Try
@@ -333,7 +333,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         'Расчет технологического трубопровода
         Dim Q, D, e2, de, V0, lamda, m, A, B, i1 As Double
         Try
@@ -378,13 +378,13 @@ Partial Public Class Form1
         TextBox52.Text = Format(i1 * 1000, "0.###")
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         TextBox54.Clear()
         TextBox53.Clear()
         TextBox52.Clear()
     End Sub
 
-    Private Sub CheckBox17_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox17_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox17.CheckedChanged
         If CheckBox17.Checked = True Then
             TextBox50.Enabled = True
             ComboBox25.Enabled = True
@@ -408,7 +408,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18.CheckedChanged
         If CheckBox18.Checked = True Then
             TextBox49.Enabled = True
         Else
@@ -416,7 +416,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         'Расчет технологического трубопровода
         Dim i1, l, h, a, hd, hm, H1, Hn As Double
         Try
