@@ -120,6 +120,10 @@ Public Class Form1Tests
             Item(C.Factor).Text = "1,10"
         End Sub
 
+        Public Function GradientResults() As String()
+            Return {Item(C.Inner).Text, Item(C.Velocity).Text, Item(C.Slope).Text}
+        End Function
+
         Public Function Results() As String()
             Return ResultRoles.Select(Function(r) Item(r).Text).ToArray()
         End Function
@@ -153,7 +157,7 @@ Public Class Form1Tests
             Using t As New PipeTab(page)
                 t.EnterPipe("2", "57", "3,5")
                 Assert.Equal("", t.Press(C.Gradient))
-                Assert.Equal({"50", "1,018", Expected(page)(0)}, {t(C.Inner).Text, t(C.Velocity).Text, t(C.Slope).Text})
+                Assert.Equal({"50", "1,018", Expected(page)(0)}, t.GradientResults())
             End Using
         Next
     End Sub
@@ -186,7 +190,7 @@ Public Class Form1Tests
             Using t As New PipeTab(page)
                 t.EnterLosses()
                 Assert.Equal("", t.Press(C.Clear))
-                Assert.Equal({"", "", ""}, {t(C.Inner).Text, t(C.Velocity).Text, t(C.Slope).Text})
+                Assert.Equal({"", "", ""}, t.GradientResults())
                 Assert.Equal("Необходимо вычислить гидравлический уклон", t.Press(C.Losses))
             End Using
         Next
@@ -207,7 +211,9 @@ Public Class Form1Tests
                 Assert.False(t(C.Lift).Enabled)
 
                 t.Check(C.LiftSwitch, True)
-                t.Press(C.Losses)
+                t(C.Lift).Text = "10"
+                Assert.Equal("", t.Press(C.Losses))
+                Assert.Equal({True, True, True, True}, t.ResultsShown())
                 t.Check(C.LossSwitch, False)
                 Assert.False(inputs.Any(Function(r) t(r).Enabled))
                 Assert.False(CType(t(C.LiftSwitch), CheckBox).Checked)
@@ -222,7 +228,7 @@ Public Class Form1Tests
         Using t As New PipeTab(0)
             t.EnterPipe("10", "57", "3,5")
             Assert.Equal("Большая скорость движения жидкости", t.Press(C.Gradient))
-            Assert.Equal({"50", "5,092", "851,057"}, {t(C.Inner).Text, t(C.Velocity).Text, t(C.Slope).Text})
+            Assert.Equal({"50", "5,092", "851,057"}, t.GradientResults())
         End Using
     End Sub
 
