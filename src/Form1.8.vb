@@ -57,13 +57,13 @@ Partial Public Class Form1
 
         ' Only Nn and Bn change between the three pipe types. An and n are the same in all three
         ' handlers.
-        Nn = 0.119 'по СНиП 2.04.02-84 (3.14)
+        Nn = 0.19 'по СНиП 2.04.02-84 (3.14)
         An = 1.0
         Bn = 0.011 'по СНиП 2.04.02-84 (табл. 2.3)
         n = 3.51
         ' i = B/(2g) · (A + n/v)^Nn / D^(Nn+1) · v², where 19.62 is 2g. With the example above: (1
-        ' + 3.51/1.273)^0.119 ≈ 1.171, 0.1^1.119 ≈ 0.0760 and v² ≈ 1.621. So i ≈ 0.000561 · 15.40
-        ' · 1.621 ≈ 0.0140 metres of head per metre of pipe.
+        ' + 3.51/1.273)^0.19 ≈ 1.286, 0.1^1.19 ≈ 0.0646 and v² ≈ 1.621. So i ≈ 0.000561 · 19.92
+        ' · 1.621 ≈ 0.0181 metres of head per metre of pipe.
         i = (Bn / 19.62) * ((An + (n / vs)) ^ Nn / D_pr ^ (Nn + 1)) * (vs ^ 2)
         ' The warning is informational only. The results below are still written.
         If vs > 2.95 Then
@@ -71,7 +71,7 @@ Partial Public Class Form1
         End If
 
         ' The diameter is shown back in millimetres. The gradient is multiplied by 1000, giving
-        ' metres per kilometre; the example shows about 13.99.
+        ' metres per kilometre; the example shows about 18.098.
         TextBox24.Text = Format((D_pr * 1000), "0.##")
         TextBox23.Text = Format(vs, "0.###")
         ' Button11 divides this text by 1000 again. It therefore works on the gradient rounded to
@@ -186,15 +186,15 @@ Partial Public Class Form1
             Label48.Visible = True
 
             ' Format returns rounded text, which is converted back into Double. Each head is
-            ' therefore rounded before later steps use it. Example: i = 0.013989, L = 500, Kp =
-            ' 1.1 and Ha = 10 give Hob = 7.69 and Hd = 6.99.
+            ' therefore rounded before later steps use it. Example: i = 0.018098, L = 500, Kp =
+            ' 1.1 and Ha = 10 give Hob = 9.95 and Hd = 9.05.
             Hob = Format((i * L * Kp), "0#.##")
             Hd = Format((i * L), "0#.##")
-            ' The local loss is taken from the already rounded Hd: 0.1 · 6.99 = 0.699. Because Hob
+            ' The local loss is taken from the already rounded Hd: 0.1 · 9.05 = 0.905. Because Hob
             ' and Hd are rounded separately, Hd + Hm can differ from Hob in the last digit. Kp = 1
             ' gives zero local loss, and Kp below 1 gives a negative one.
             Hm = Format(((Kp - 1) * Hd), "0#.###")
-            ' Inlet head is lift height plus total loss; in the example, 10 + 7.69 = 17.69 m.
+            ' Inlet head is lift height plus total loss; in the example, 10 + 9.95 = 19.95 m.
             Hn = Format((Ha + Hob), "0#.##")
 
             Label51.Visible = True
@@ -459,7 +459,7 @@ Partial Public Class Form1
 
         vs = (4 * Q) / (3.142 * D_pr ^ 2)
 
-        Nn = 0.119 'по СНиП 2.04.02-84 (3.14)
+        Nn = 0.19 'по СНиП 2.04.02-84 (3.14)
         An = 1.0
         Bn = 0.01385 'по СНиП 2.04.02-84 (табл. 2.3)
         n = 3.51

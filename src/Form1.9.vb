@@ -33,12 +33,12 @@ Partial Public Class Form1
         de = D - (2 * e2)
         ' Flow over the bore area, with pi taken as 3.142.
         V0 = (4 * Q) / (3.142 * (de ^ 2))
-        lamda = 0.119
+        lamda = 0.19
         m = 1
         A = 0.011
         B = 3.51
-        ' Worked figures: Q 2, D 57 and e2 3.5 give de 0.05, V0 about 1.019 and i1 about 0.0198,
-        ' shown as 19.8. A zero Q makes V0 zero and B/V0 infinite, so i1 comes out NaN and no
+        ' Worked figures: Q 2, D 57 and e2 3.5 give de 0.05, V0 about 1.019 and i1 about 0.0273,
+        ' shown as 27.3. A zero Q makes V0 zero and B/V0 infinite, so i1 comes out NaN and no
         ' exception is raised.
         i1 = (A / 19.62) * (((m + B / V0) ^ lamda) / (de ^ (lamda + 1))) * (V0 ^ 2)
         ' This is only a warning; the results below are still written whatever the speed.
@@ -207,7 +207,7 @@ Partial Public Class Form1
         End Try
         de = D - (2 * e2)
         V0 = (4 * Q) / (3.142 * de ^ 2)
-        lamda = 0.119
+        lamda = 0.19
         m = 1
         A = 0.01574
         B = 3.51
@@ -362,7 +362,7 @@ Partial Public Class Form1
         End Try
         de = D - (2 * e2)
         V0 = (4 * Q) / (3.142 * (de ^ 2))
-        lamda = 0.119
+        lamda = 0.19
         m = 1
         ' A is the only constant that differs between the three sections.
         A = 0.01385
