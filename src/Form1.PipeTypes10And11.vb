@@ -126,7 +126,7 @@ Partial Public Class Form1
         Else
             ' Unchecking also runs CheckBox20's handler. The head result fields are hidden so
             ' values from an earlier run do not stay visible.
-            CheckBox20.CheckState = 0
+            CheckBox20.CheckState = CheckState.Unchecked
 
             TextBox56.Enabled = False
             ComboBox28.Enabled = False
@@ -314,7 +314,7 @@ Partial Public Class Form1
         Else
             ' As in CheckBox19: this also disables TextBox61 through CheckBox22's handler and
             ' hides this set's results.
-            CheckBox22.CheckState = 0
+            CheckBox22.CheckState = CheckState.Unchecked
 
             TextBox62.Enabled = False
             ComboBox31.Enabled = False
