@@ -13,7 +13,7 @@ Partial Public Class Form1
 
     'Расчет гидравлического уклона при расходе жидкости до 55 м3/ч
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim dq, D, XX, B0, b, b1, x, A1, c, I As Double
+        Dim dq, D, s, B0, b, Din, x, v, c, I As Double
         Try
             dq = Convert.ToDouble(TextBox1.Text) / 1000
         Catch ex As Exception
@@ -31,7 +31,7 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Try
-            XX = Convert.ToDouble(ComboBox2.Text) / 1000
+            s = Convert.ToDouble(ComboBox2.Text) / 1000
         Catch ex As Exception
             MessageBox.Show("Задай толщину стенки трубы", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ComboBox2.SelectAll()
@@ -40,21 +40,21 @@ Partial Public Class Form1
         End Try
         ' Inner diameter in metres. It stays positive only while the wall is thinner than half the
         ' diameter.
-        b1 = D - 2 * XX
+        Din = D - 2 * s
         ' Mean velocity v = Q / (π d²/4), with π taken as 3.142. Example: D = 57 and wall 3.5 give
-        ' b1 = 0.050 m; a flow of 2 gives dq = 0.002 and A1 ≈ 1.018 m/s.
-        A1 = 4 * dq / (3.142 * b1 ^ 2)
+        ' Din = 0.050 m; a flow of 2 gives dq = 0.002 and v ≈ 1.018 m/s.
+        v = 4 * dq / (3.142 * Din ^ 2)
         x = 0.226
         B0 = 1
         b = 0.0159
         c = 0.684
-        I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
+        I = b / 19.62 * (((B0 + c / v) ^ x) / (Din ^ (x + 1))) * v ^ 2
         ' The speed warning only informs; the results below are still written.
-        If A1 > 2.95 Then
+        If v > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
-        TextBox2.Text = Format(b1 * 1000, "0.##")
-        TextBox3.Text = Format(A1, "0.###")
+        TextBox2.Text = Format(Din * 1000, "0.##")
+        TextBox3.Text = Format(v, "0.###")
         ' The gradient is shown multiplied by 1000 and rounded to three decimals. Button2_Click
         ' reads it back from this box, so the head calculation uses the rounded, possibly
         ' hand-edited value.
@@ -63,7 +63,7 @@ Partial Public Class Form1
 
     'Расчет напора
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim I, l, x, h, HM, HE, HK, HM1 As Double
+        Dim I, l, Ha, h, HM, HE, HK, Hn As Double
         Try
             ' The gradient is read from the displayed text, not recomputed. An empty box, whether
             ' never computed or cleared by Button3, lands in the Catch.
@@ -94,7 +94,7 @@ Partial Public Class Form1
             End Try
             If CheckBox2.Checked = True Then
                 Try
-                    x = Convert.ToDouble(TextBox6.Text)
+                    Ha = Convert.ToDouble(TextBox6.Text)
                 Catch ex As Exception
                     MessageBox.Show("Укажи геометрическую высоту подъема", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TextBox6.SelectAll()
@@ -102,18 +102,18 @@ Partial Public Class Form1
                     Exit Sub
                 End Try
             Else
-                ' Without the lift option x is zero, so the inlet head equals the pipeline loss
+                ' Without the lift option Ha is zero, so the inlet head equals the pipeline loss
                 ' HK.
-                x = 0.0
+                Ha = 0.0
             End If
             ' HK is the whole loss I·l·h, HE the loss along the length I·l, HM the local part (h −
-            ' 1)·HE, and HM1 adds the lift x. Each value is rounded through Format before use, so
+            ' 1)·HE, and Hn adds the lift Ha. Each value is rounded through Format before use, so
             ' HM is built from the rounded HE and HK need not equal HE + HM exactly. Example: I =
-            ' 0.012, l = 500, h = 1.1, x = 10 gives HE = 6, HK = 6.6, HM = 0.6, HM1 = 16.6.
+            ' 0.012, l = 500, h = 1.1, Ha = 10 gives HE = 6, HK = 6.6, HM = 0.6, Hn = 16.6.
             HK = CDbl(Format(I * l * h, "0.##"))
             HE = CDbl(Format(I * l, "0.##"))
             HM = CDbl(Format((h - 1) * HE, "0.###"))
-            HM1 = CDbl(Format(x + HK, "0.##"))
+            Hn = CDbl(Format(Ha + HK, "0.##"))
             Label11.Visible = True : TextBox68.Visible = True
             Label12.Visible = True : TextBox69.Visible = True
             Label13.Visible = True : TextBox70.Visible = True
@@ -125,7 +125,7 @@ Partial Public Class Form1
             Label13.Text = "по длине - "
             TextBox70.Text = CStr(HE)
             Label14.Text = "Напор в начале трубопровода - "
-            TextBox71.Text = CStr(HM1) & " м"
+            TextBox71.Text = CStr(Hn) & " м"
         Else
             MessageBox.Show("Введите исходные данные", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -177,7 +177,7 @@ Partial Public Class Form1
 
     'Расчет при расходе жидкости 55-120 м3/ч
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim dq, D, XX, B0, b, b1, x, A1, c, I As Double
+        Dim dq, D, s, B0, b, Din, x, v, c, I As Double
         Try
             dq = Convert.ToDouble(TextBox9.Text) / 1000
         Catch ex As Exception
@@ -195,27 +195,27 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Try
-            XX = Convert.ToDouble(ComboBox5.Text) / 1000
+            s = Convert.ToDouble(ComboBox5.Text) / 1000
         Catch ex As Exception
             MessageBox.Show("Задай толщину стенки трубы", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ComboBox5.SelectAll()
             ComboBox5.Focus()
             Exit Sub
         End Try
-        b1 = D - 2 * XX
-        A1 = 4 * dq / (3.142 * b1 ^ 2)
+        Din = D - 2 * s
+        v = 4 * dq / (3.142 * Din ^ 2)
         ' Same formula as Button1_Click, with coefficients for the 55–120 range; only x, b and c
         ' differ.
         x = 0.284
         B0 = 1
         b = 0.0144
         c = 2.36
-        I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
-        If A1 > 2.95 Then
+        I = b / 19.62 * (((B0 + c / v) ^ x) / (Din ^ (x + 1))) * v ^ 2
+        If v > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
-        TextBox12.Text = Format(b1 * 1000, "0.##")
-        TextBox11.Text = Format(A1, "0.###")
+        TextBox12.Text = Format(Din * 1000, "0.##")
+        TextBox11.Text = Format(v, "0.###")
         TextBox10.Text = Format(I * 1000, "0.###")
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class Form1
 
     'Нажатие кнопки "Расчет напора"
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim I, l, x, h, HM, HE, HK, HM1 As Double
+        Dim I, l, Ha, h, HM, HE, HK, Hn As Double
         Try
             I = Convert.ToDouble(TextBox10.Text) / 1000
         Catch ex As Exception
@@ -287,7 +287,7 @@ Partial Public Class Form1
             End Try
             If CheckBox4.Checked = True Then
                 Try
-                    x = Convert.ToDouble(TextBox7.Text)
+                    Ha = Convert.ToDouble(TextBox7.Text)
                 Catch ex As Exception
                     MessageBox.Show("Укажи геометрическую высоту подъема", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TextBox7.SelectAll()
@@ -295,7 +295,7 @@ Partial Public Class Form1
                     Exit Sub
                 End Try
             Else
-                x = 0.0
+                Ha = 0.0
             End If
             Label25.Visible = True
             Label22.Visible = True
@@ -306,7 +306,7 @@ Partial Public Class Form1
             HK = CDbl(Format(I * l * h, "0#.##"))
             HE = CDbl(Format(I * l, "0#.##"))
             HM = CDbl(Format((h - 1) * HE, "0#.###"))
-            HM1 = CDbl(Format(x + HK, "0#.##"))
+            Hn = CDbl(Format(Ha + HK, "0#.##"))
             Label25.Visible = True : TextBox75.Visible = True
             Label24.Visible = True : TextBox74.Visible = True
             Label23.Visible = True : TextBox73.Visible = True
@@ -318,7 +318,7 @@ Partial Public Class Form1
             Label23.Text = "по длине - "
             TextBox73.Text = CStr(HE)
             Label22.Text = "Напор в начале трубопровода - "
-            TextBox72.Text = CStr(HM1) & " м"
+            TextBox72.Text = CStr(Hn) & " м"
         Else
             MessageBox.Show("Введите исходные данные", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -326,7 +326,7 @@ Partial Public Class Form1
 
     'Расчет при расходе жидкости 120-185 м3/ч
     Private Sub Button9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim dq, D, XX, B0, b, b1, x, A1, c, I As Double
+        Dim dq, D, s, B0, b, Din, x, v, c, I As Double
         Try
             dq = Convert.ToDouble(TextBox15.Text) / 1000
         Catch ex As Exception
@@ -344,32 +344,32 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Try
-            XX = Convert.ToDouble(ComboBox8.Text) / 1000
+            s = Convert.ToDouble(ComboBox8.Text) / 1000
         Catch ex As Exception
             MessageBox.Show("Задай толщину стенки трубы", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ComboBox8.SelectAll()
             ComboBox8.Focus()
             Exit Sub
         End Try
-        b1 = D - 2 * XX
-        A1 = 4 * dq / (3.142 * b1 ^ 2)
-        If A1 < 1.2 Then
+        Din = D - 2 * s
+        v = 4 * dq / (3.142 * Din ^ 2)
+        If v < 1.2 Then
             x = 0.3
             B0 = 1.0
             b = 0.0179
             c = 0.867
-            GoTo iii
+            GoTo GradientFormula
         End If
         x = 0.3
         B0 = 1
         b = 0.021
         c = 0
-iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
-        If A1 > 2.95 Then
+GradientFormula: I = b / 19.62 * (((B0 + c / v) ^ x) / (Din ^ (x + 1))) * v ^ 2
+        If v > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
-        TextBox18.Text = Format(b1 * 1000, "0.##")
-        TextBox17.Text = Format(A1, "0.###")
+        TextBox18.Text = Format(Din * 1000, "0.##")
+        TextBox17.Text = Format(v, "0.###")
         TextBox16.Text = Format(I * 1000, "0.###")
     End Sub
 
@@ -414,7 +414,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
 
     'Нажатие кнопки "Расчет напора"
     Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim I, l, x, h, HM, HE, HK, HM1 As Double
+        Dim I, l, Ha, h, HM, HE, HK, Hn As Double
         Try
             I = Convert.ToDouble(TextBox16.Text) / 1000
         Catch ex As Exception
@@ -441,7 +441,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
             End Try
             If CheckBox6.Checked = True Then
                 Try
-                    x = Convert.ToDouble(TextBox13.Text)
+                    Ha = Convert.ToDouble(TextBox13.Text)
                 Catch ex As Exception
                     MessageBox.Show("Укажи геометрическую высоту подъема", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TextBox13.SelectAll()
@@ -449,7 +449,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
                     Exit Sub
                 End Try
             Else
-                x = 0.0
+                Ha = 0.0
             End If
             Label38.Visible = True
             Label37.Visible = True
@@ -458,7 +458,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
             HK = CDbl(Format(I * l * h, "0#.##"))
             HE = CDbl(Format(I * l, "0#.##"))
             HM = CDbl(Format((h - 1) * HE, "0#.###"))
-            HM1 = CDbl(Format(x + HK, "0#.##"))
+            Hn = CDbl(Format(Ha + HK, "0#.##"))
             Label38.Visible = True : TextBox79.Visible = True
             Label37.Visible = True : TextBox78.Visible = True
             Label36.Visible = True : TextBox77.Visible = True
@@ -470,7 +470,7 @@ iii:    I = b / 19.62 * (((B0 + c / A1) ^ x) / (b1 ^ (x + 1))) * A1 ^ 2
             Label36.Text = "по длине - "
             TextBox77.Text = CStr(HE)
             Label35.Text = "Напор в начале трубопровода - "
-            TextBox76.Text = CStr(HM1) & " м"
+            TextBox76.Text = CStr(Hn) & " м"
         Else
             MessageBox.Show("Введите исходные данные", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
