@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         'Расчет сточно - дренажной
-        Dim Q, D, e2, de, V0, i1, lamda, m, A, B As Double
+        Dim Q, D, s, de, V0, i1, m, A0, A, B As Double
         Try
             Q = Convert.ToDouble(TextBox39.Text) / 1000
         Catch ex As Exception
@@ -21,26 +21,26 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Try
-            e2 = Convert.ToDouble(ComboBox20.Text) / 1000
+            s = Convert.ToDouble(ComboBox20.Text) / 1000
         Catch ex As Exception
             MessageBox.Show("Задай толщину стенки трубы", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ComboBox20.SelectAll()
             ComboBox20.Focus()
             Exit Sub
         End Try
-        ' de must stay positive. With e2 at half of D it is zero, and V0 becomes infinite because
+        ' de must stay positive. With s at half of D it is zero, and V0 becomes infinite because
         ' Double division does not throw.
-        de = D - (2 * e2)
+        de = D - (2 * s)
         ' Flow over the bore area, with pi taken as 3.142.
         V0 = (4 * Q) / (3.142 * (de ^ 2))
-        lamda = 0.19
-        m = 1
+        m = 0.19
+        A0 = 1
         A = 0.011
         B = 3.51
-        ' Worked figures: Q 2, D 57 and e2 3.5 give de 0.05, V0 about 1.019 and i1 about 0.0273,
+        ' Worked figures: Q 2, D 57 and s 3.5 give de 0.05, V0 about 1.019 and i1 about 0.0273,
         ' shown as 27.3. A zero Q makes V0 zero and B/V0 infinite, so i1 comes out NaN and no
         ' exception is raised.
-        i1 = (A / 19.62) * (((m + B / V0) ^ lamda) / (de ^ (lamda + 1))) * (V0 ^ 2)
+        i1 = (A / 19.62) * (((A0 + B / V0) ^ m) / (de ^ (m + 1))) * (V0 ^ 2)
         ' This is only a warning; the results below are still written whatever the speed.
         If V0 > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -95,7 +95,7 @@ Partial Public Class Form1
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         'Расчет сточно - дренажной
-        Dim i1, l, h, a, hd, hm, H1, Hn As Double
+        Dim i1, l, h, Ha, Hob, Hd, Hm, Hn As Double
         Try
             ' i1 is read back from the text that Button21 wrote, then divided by 1000 to undo its
             ' display scale. It therefore carries only the three decimals of that display, plus
@@ -130,7 +130,7 @@ Partial Public Class Form1
             If CheckBox14.Checked = True Then
                 'таким образом введена возможность указать подъем. если есть то нет...
                 Try
-                    a = Convert.ToDouble(TextBox37.Text)
+                    Ha = Convert.ToDouble(TextBox37.Text)
                 Catch ex As Exception
                     MessageBox.Show("Укажи геометрическую высоту подъема", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TextBox37.SelectAll()
@@ -138,7 +138,7 @@ Partial Public Class Form1
                     Exit Sub
                 End Try
             Else
-                a = 0
+                Ha = 0
             End If
             ' The labels are made visible before the results are filled in. CheckBox13 hides them
             ' again when unchecked.
@@ -147,16 +147,16 @@ Partial Public Class Form1
             Label88.Visible = True
             Label87.Visible = True
             ' Each result goes through Format and back into a Double. It is rounded here to two
-            ' decimals (three for H1), and the later steps use the rounded figures, not the raw
+            ' decimals (three for Hm), and the later steps use the rounded figures, not the raw
             ' products.
-            hd = Format(i1 * l * h, "0#.##")
-            hm = Format(i1 * l, "0#.##")
-            ' This uses the rounded hm, so it is the part of hd beyond the length loss. With i1
-            ' 0.0198, l 100 and h 1.1, hm is 1.98, hd is 2.18 and this is 0.198.
-            H1 = Format((h - 1) * hm, "0#.###")
-            ' Lift is added to the rounded hd. With a of 5 and hd of 2.18 the head is 7.18. When
-            ' the lift option is off, a is zero and the head equals hd alone.
-            Hn = Format(a + hd, "0#.##")
+            Hob = Format(i1 * l * h, "0#.##")
+            Hd = Format(i1 * l, "0#.##")
+            ' This uses the rounded Hd, so it is the part of Hob beyond the length loss. With i1
+            ' 0.0198, l 100 and h 1.1, Hd is 1.98, Hob is 2.18 and this is 0.198.
+            Hm = Format((h - 1) * Hd, "0#.###")
+            ' Lift is added to the rounded Hob. With Ha of 5 and Hob of 2.18 the head is 7.18. When
+            ' the lift option is off, Ha is zero and the head equals Hob alone.
+            Hn = Format(Ha + Hob, "0#.##")
             Label90.Visible = True
             TextBox95.Visible = True
             Label89.Visible = True
@@ -166,11 +166,11 @@ Partial Public Class Form1
             Label87.Visible = True
             TextBox92.Visible = True
             Label90.Text = "в трубопроводе - "
-            TextBox95.Text = hd
+            TextBox95.Text = Hob
             Label89.Text = "на местные сопротивления - "
-            TextBox94.Text = H1
+            TextBox94.Text = Hm
             Label88.Text = "по длине - "
-            TextBox93.Text = hm
+            TextBox93.Text = Hd
             Label87.Text = "Напор в начале трубопровода - "
             TextBox92.Text = Hn & " м"
         Else
@@ -180,7 +180,7 @@ Partial Public Class Form1
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         'Расчет производственной системы
-        Dim Q, D, e2, de, V0, lamda, m, A, B, i1 As Double
+        Dim Q, D, s, de, V0, m, A0, A, B, i1 As Double
         Try
             Q = Convert.ToDouble(TextBox45.Text) / 1000
         Catch ex As Exception
@@ -198,22 +198,22 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Try
-            e2 = Convert.ToDouble(ComboBox23.Text) / 1000
+            s = Convert.ToDouble(ComboBox23.Text) / 1000
         Catch ex As Exception
             MessageBox.Show("Задай толщину стенки трубы", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ComboBox23.SelectAll()
             ComboBox23.Focus()
             Exit Sub
         End Try
-        de = D - (2 * e2)
+        de = D - (2 * s)
         V0 = (4 * Q) / (3.142 * de ^ 2)
-        lamda = 0.19
-        m = 1
+        m = 0.19
+        A0 = 1
         A = 0.01574
         B = 3.51
         ' This is the same formula and constants as Button21 apart from A. A change to one
         ' section's formula needs the same change in the other two.
-        i1 = (A / 19.62) * (((m + B / V0) ^ lamda) / (de ^ (lamda + 1))) * (V0 ^ 2)
+        i1 = (A / 19.62) * (((A0 + B / V0) ^ m) / (de ^ (m + 1))) * (V0 ^ 2)
         If V0 > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -264,7 +264,7 @@ Partial Public Class Form1
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         'Расчет производственной системы
-        Dim i1, l, h, a, hd, hm, H1, Hn As Double
+        Dim i1, l, h, Ha, Hob, Hd, Hm, Hn As Double
         Try
             ' i1 comes from the text Button24 wrote, so it carries that display's rounding.
             i1 = Convert.ToDouble(TextBox46.Text) / 1000
@@ -293,7 +293,7 @@ Partial Public Class Form1
             If CheckBox16.Checked = True Then
                 'таким образом введена возможность указать подъем. если есть то нет...
                 Try
-                    a = Convert.ToDouble(TextBox43.Text)
+                    Ha = Convert.ToDouble(TextBox43.Text)
                 Catch ex As Exception
                     MessageBox.Show("Укажи геометрическую высоту подъема", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TextBox43.SelectAll()
@@ -301,17 +301,17 @@ Partial Public Class Form1
                     Exit Sub
                 End Try
             Else
-                a = 0
+                Ha = 0
             End If
             Label103.Visible = True
             Label102.Visible = True
             Label101.Visible = True
             Label100.Visible = True
-            ' Rounded as in Button20, so H1 and Hn are built from the two-decimal hd and hm.
-            hd = Format(i1 * l * h, "0#.##")
-            hm = Format(i1 * l, "0#.##")
-            H1 = Format((h - 1) * hm, "0#.###")
-            Hn = Format(a + hd, "0#.##")
+            ' Rounded as in Button20, so Hm and Hn are built from the two-decimal Hob and Hd.
+            Hob = Format(i1 * l * h, "0#.##")
+            Hd = Format(i1 * l, "0#.##")
+            Hm = Format((h - 1) * Hd, "0#.###")
+            Hn = Format(Ha + Hob, "0#.##")
             Label103.Visible = True
             TextBox99.Visible = True
             Label102.Visible = True
@@ -321,11 +321,11 @@ Partial Public Class Form1
             Label100.Visible = True
             TextBox96.Visible = True
             Label103.Text = "в трубопроводе - "
-            TextBox99.Text = hd
+            TextBox99.Text = Hob
             Label102.Text = "на местные сопротивления - "
-            TextBox98.Text = H1
+            TextBox98.Text = Hm
             Label101.Text = "по длине - "
-            TextBox97.Text = hm
+            TextBox97.Text = Hd
             Label100.Text = "Напор в начале трубопровода - "
             TextBox96.Text = Hn & " м"
         Else
@@ -335,7 +335,7 @@ Partial Public Class Form1
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         'Расчет технологического трубопровода
-        Dim Q, D, e2, de, V0, lamda, m, A, B, i1 As Double
+        Dim Q, D, s, de, V0, m, A0, A, B, i1 As Double
         Try
             Q = Convert.ToDouble(TextBox51.Text) / 1000
         Catch ex As Exception
@@ -353,21 +353,21 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Try
-            e2 = Convert.ToDouble(ComboBox26.Text) / 1000
+            s = Convert.ToDouble(ComboBox26.Text) / 1000
         Catch ex As Exception
             MessageBox.Show("Задай толщину стенки трубы", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ComboBox26.SelectAll()
             ComboBox26.Focus()
             Exit Sub
         End Try
-        de = D - (2 * e2)
+        de = D - (2 * s)
         V0 = (4 * Q) / (3.142 * (de ^ 2))
-        lamda = 0.19
-        m = 1
+        m = 0.19
+        A0 = 1
         ' A is the only constant that differs between the three sections.
         A = 0.01385
         B = 3.51
-        i1 = (A / 19.62) * (((m + B / V0) ^ lamda) / (de ^ (lamda + 1))) * (V0 ^ 2)
+        i1 = (A / 19.62) * (((A0 + B / V0) ^ m) / (de ^ (m + 1))) * (V0 ^ 2)
         If V0 > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -418,7 +418,7 @@ Partial Public Class Form1
 
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         'Расчет технологического трубопровода
-        Dim i1, l, h, a, hd, hm, H1, Hn As Double
+        Dim i1, l, h, Ha, Hob, Hd, Hm, Hn As Double
         Try
             ' i1 comes from the text Button27 wrote, so it carries that display's rounding.
             i1 = Convert.ToDouble(TextBox52.Text) / 1000
@@ -447,7 +447,7 @@ Partial Public Class Form1
             If CheckBox18.Checked = True Then
                 'таким образом введена возможность указать подъем. если есть то нет...
                 Try
-                    a = Convert.ToDouble(TextBox49.Text)
+                    Ha = Convert.ToDouble(TextBox49.Text)
                 Catch ex As Exception
                     MessageBox.Show("Укажи геометрическую высоту подъема", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     TextBox49.SelectAll()
@@ -455,17 +455,17 @@ Partial Public Class Form1
                     Exit Sub
                 End Try
             Else
-                a = 0
+                Ha = 0
             End If
             Label116.Visible = True
             Label115.Visible = True
             Label114.Visible = True
             Label113.Visible = True
-            ' Rounded as in Button20, so H1 and Hn are built from the two-decimal hd and hm.
-            hd = Format(i1 * l * h, "0#.##")
-            hm = Format(i1 * l, "0#.##")
-            H1 = Format((h - 1) * hm, "0#.###")
-            Hn = Format(a + hd, "0#.##")
+            ' Rounded as in Button20, so Hm and Hn are built from the two-decimal Hob and Hd.
+            Hob = Format(i1 * l * h, "0#.##")
+            Hd = Format(i1 * l, "0#.##")
+            Hm = Format((h - 1) * Hd, "0#.###")
+            Hn = Format(Ha + Hob, "0#.##")
             Label116.Visible = True
             TextBox103.Visible = True
             Label115.Visible = True
@@ -475,11 +475,11 @@ Partial Public Class Form1
             Label113.Visible = True
             TextBox100.Visible = True
             Label116.Text = "в трубопроводе - "
-            TextBox103.Text = hd
+            TextBox103.Text = Hob
             Label115.Text = "на местные сопротивления - "
-            TextBox102.Text = H1
+            TextBox102.Text = Hm
             Label114.Text = "по длине - "
-            TextBox101.Text = hm
+            TextBox101.Text = Hd
             Label113.Text = "Напор в начале трубопровода - "
             TextBox100.Text = Hn & " м"
         Else
