@@ -51,10 +51,10 @@ Partial Public Class Form1
         Dim d As Double
         Dim S As Double
         Dim n As Double
-        Dim l As Double
+        Dim A1 As Double
         Dim Dh As Double
         Dim a As Double
-        Dim g As Double
+        Dim v As Double
         Dim p As Double
         Dim i As Double
         Try
@@ -87,23 +87,23 @@ Partial Public Class Form1
         ' Example: d = 108 mm, S = 4 mm gives Dh = 0.1 m. If S is half of d or more, Dh is zero or
         ' negative; Double arithmetic then yields Infinity or NaN rather than an exception.
         Dh = d - 2 * S
-        ' 3.142 stands in for pi, so g = Q / (pi·Dh²/4). Example: 0.01 / (3.142·0.01/4) ≈ 1.273.
-        g = 4 * Qw / (3.142 * Dh ^ 2)
+        ' 3.142 stands in for pi, so v = Q / (pi·Dh²/4). Example: 0.01 / (3.142·0.01/4) ≈ 1.273.
+        v = 4 * Qw / (3.142 * Dh ^ 2)
 
         n = 0.226
         a = 0
-        l = 0.01344
+        A1 = 0.01344
         p = 1.0
-        ' With a = 0 and p = 1 the bracket reduces to g^-0.226, so i scales as g^1.774 / Dh^1.226.
-        ' Example: g = 1.273, Dh = 0.1 gives i ≈ 0.0177. Zero flow makes g = 0, p/g Infinity, and
+        ' With a = 0 and p = 1 the bracket reduces to v^-0.226, so i scales as v^1.774 / Dh^1.226.
+        ' Example: v = 1.273, Dh = 0.1 gives i ≈ 0.0177. Zero flow makes v = 0, p/v Infinity, and
         ' i NaN.
-        i = l / (9.81 * 2) * ((a + p / g) ^ n / Dh ^ (n + 1)) * g ^ 2
+        i = A1 / (9.81 * 2) * ((a + p / v) ^ n / Dh ^ (n + 1)) * v ^ 2
         ' This is only a warning; the results below are still written.
-        If g > 2.95 Then
+        If v > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
         TextBox60.Text = (Format(Dh * 1000, "0.##"))
-        TextBox59.Text = Format(g, "0.###")
+        TextBox59.Text = Format(v, "0.###")
         ' Three decimals are kept. Button29 divides this text by 1000, so it works with the
         ' rounded slope, not with i.
         TextBox58.Text = Format(i * 1000, "0.###")
@@ -161,7 +161,7 @@ Partial Public Class Form1
         Dim kmp As Double
         Dim Hl As Double
         Dim Hmp As Double
-        Dim s As Double
+        Dim Hn As Double
         Dim Hp As Double
         Dim i As Double
 
@@ -217,7 +217,7 @@ Partial Public Class Form1
             ' Hmp = 1.77.
             Hmp = Format((kmp - 1) * Hp, "0#.###") 'потеря в местных сопротивлениях
             ' Example: Ho = 20 with Hl = 10.62 gives 30.62.
-            s = Format(Ho + Hl, "0#.##") 'значение суммы неизвестного нопора и потери на собственном весе
+            Hn = Format(Ho + Hl, "0#.##") 'значение суммы неизвестного нопора и потери на собственном весе
 
             Label129.Visible = True
             TextBox107.Visible = True
@@ -235,7 +235,7 @@ Partial Public Class Form1
             Label127.Text = "по длине - "
             TextBox105.Text = Hp
             Label126.Text = "Напор в начале трубопровода - "
-            TextBox104.Text = s & " м"
+            TextBox104.Text = Hn & " м"
         Else
             MessageBox.Show("Введите исходные данные", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
@@ -243,7 +243,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same calculation as Button30 on the second set of controls. Only the coefficient in l
+    ''' Same calculation as Button30 on the second set of controls. Only the coefficient A1
     ''' differs, so any formula change must be made in both.
     ''' </summary>
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
@@ -251,10 +251,10 @@ Partial Public Class Form1
         Dim d As Double
         Dim S As Double
         Dim n As Double
-        Dim l As Double
+        Dim A1 As Double
         Dim Dh As Double
         Dim a As Double
-        Dim g As Double
+        Dim v As Double
         Dim p As Double
         Dim i As Double
         Try
@@ -283,20 +283,20 @@ Partial Public Class Form1
         End Try
 
         Dh = d - 2 * S
-        g = 4 * Qw / (3.142 * Dh ^ 2)
+        v = 4 * Qw / (3.142 * Dh ^ 2)
 
         n = 0.226
         a = 0
         ' This is the only value that differs from Button30 (0.01344 there).
-        l = 0.01461
+        A1 = 0.01461
         p = 1.0
-        i = l / (9.81 * 2) * ((a + p / g) ^ n / Dh ^ (n + 1)) * g ^ 2
+        i = A1 / (9.81 * 2) * ((a + p / v) ^ n / Dh ^ (n + 1)) * v ^ 2
 
-        If g > 2.95 Then
+        If v > 2.95 Then
             MessageBox.Show("Большая скорость движения жидкости", "Результат", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
         TextBox66.Text = (Format(Dh * 1000, "0.##"))
-        TextBox65.Text = Format(g, "0.###")
+        TextBox65.Text = Format(v, "0.###")
         TextBox64.Text = Format(i * 1000, "0.###")
     End Sub
 
@@ -348,7 +348,7 @@ Partial Public Class Form1
         Dim kmp As Double
         Dim Hl As Double
         Dim Hmp As Double
-        Dim s As Double
+        Dim Hn As Double
         Dim Hp As Double
         Dim i As Double
 
@@ -398,7 +398,7 @@ Partial Public Class Form1
             Hl = Format(i * l * kmp, "0#.##") 'потеря в трубопроводе напора
             Hp = Format(i * l, "0#.##") 'потеря по длине
             Hmp = Format((kmp - 1) * Hp, "0#.###") 'потеря в местных сопротивлениях
-            s = Format(Ho + Hl, "0#.##") 'значение суммы неизвестного нопора и потери на собственном весе
+            Hn = Format(Ho + Hl, "0#.##") 'значение суммы неизвестного нопора и потери на собственном весе
 
             Label142.Visible = True
             TextBox111.Visible = True
@@ -416,7 +416,7 @@ Partial Public Class Form1
             Label140.Text = "по длине - "
             TextBox109.Text = Hp
             Label139.Text = "Напор в начале трубопровода - "
-            TextBox108.Text = s & " м"
+            TextBox108.Text = Hn & " м"
         Else
             MessageBox.Show("Введите исходные данные", "Ввод данных", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
