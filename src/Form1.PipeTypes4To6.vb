@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Gradient for the first pipe type. It fills the inner diameter, velocity and gradient boxes.
+    ''' Gradient for pipe type 4. It fills the inner diameter, velocity and gradient boxes.
     ''' Button11 later reads the gradient back from TextBox22, so this has to run first.
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
@@ -55,7 +55,7 @@ Partial Public Class Form1
         ' becomes infinite and i is not a finite number.
         vs = (4 * Q) / (3.142 * D_pr ^ 2)
 
-        ' Only Nn and Bn change between the three pipe types. An and n are the same in all three
+        ' Only Bn changes between pipe types 4, 5 and 6. Nn, An and n are the same in all three
         ' handlers.
         Nn = 0.19 'по СНиП 2.04.02-84 (3.14)
         An = 1.0
@@ -124,7 +124,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Head losses for the first pipe type. It combines the gradient from TextBox22 with length L
+    ''' Head losses for pipe type 4. It combines the gradient from TextBox22 with length L
     ''' in metres, the local-loss factor Kp and an optional lift height Ha.
     ''' </summary>
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
@@ -223,7 +223,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same calculation as Button12 for the second pipe type, with its own Nn and Bn. Results go to
+    ''' Same calculation as Button12 for pipe type 5, with its own Bn. Results go to
     ''' TextBox28–30, which Button14 reads.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
@@ -293,7 +293,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same reset as CheckBox7, for the second pipe type.
+    ''' Same reset as CheckBox7, for pipe type 5.
     ''' </summary>
     Private Sub CheckBox9_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
         If CheckBox9.Checked = True Then
@@ -414,7 +414,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same calculation for the third pipe type. Results go to TextBox34–36, which Button17 reads.
+    ''' Same calculation for pipe type 6. Results go to TextBox34–36, which Button17 reads.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim n As Double 'кинетический коэффициент
@@ -483,7 +483,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same reset as CheckBox7, for the third pipe type.
+    ''' Same reset as CheckBox7, for pipe type 6.
     ''' </summary>
     Private Sub CheckBox11_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
         If CheckBox11.Checked = True Then
